@@ -1,4 +1,4 @@
-Public Class ALyS
+Public Class Alfa
 
     ''' <summary>
     ''' All 36 buttons share this handler; a new button must be added to the Handles list.

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ALyS
+Partial Class Alfa
     Inherits System.Windows.Forms.Form
 
     'Form überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
@@ -571,6 +571,7 @@ Partial Class ALyS
         Me.Controls.Add(Me.Button25)
         Me.Controls.Add(Me.Button1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Name = "ALyS"
         Me.Text = "ALyS"
         Me.ResumeLayout(False)

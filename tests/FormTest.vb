@@ -1,0 +1,57 @@
+''' <summary>
+''' Drives the program's own default forms, each test in a new empty folder that is both the
+''' current folder (001 reads it when the bar is made) and MP.
+''' </summary>
+Public MustInherit Class FormTest
+    Protected Dir As String
+
+    <SetUp> Public Sub StartInEmptyFolder()
+        Dir = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(Dir)
+        ChDir(Dir)
+        MP = Dir & "\"
+        Forms.EF23.Show()
+    End Sub
+
+    <TearDown> Public Sub CloseForms()
+        Forms.Alfa = Nothing
+        Forms.EF23 = Nothing
+        ChDir(IO.Path.GetTempPath())
+        IO.Directory.Delete(Dir, True)
+    End Sub
+
+    Protected Function Lines(path As String) As String()
+        Return IO.File.ReadAllLines(IO.Path.Combine(Dir, path))
+    End Function
+
+    ' Calls a control's protected On... method, so its event and the form's Handles clause run.
+    Protected Shared Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(c, {If(e, EventArgs.Empty)})
+    End Sub
+
+    Protected Shared Sub Press(c As Control, button As MouseButtons, Optional x As Integer = 0, Optional y As Integer = 0)
+        Raise(c, "OnMouseDown", New MouseEventArgs(button, 1, x, y, 0))
+    End Sub
+
+    ' Types text into a box and presses Enter.
+    Protected Shared Sub Enter(box As ComboBox, text As String)
+        box.Text = text
+        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
+    ' Adds an entry to a box and chooses it from the list.
+    Protected Shared Sub Pick(box As ComboBox, text As String)
+        Enter(box, text)
+        box.SelectedItem = text
+    End Sub
+
+    Protected Shared Function Fields() As ComboBox()
+        Return {Forms.EF23.iField1, Forms.EF23.iField2, Forms.EF23.iField3, Forms.EF23.iField4}
+    End Function
+
+    Protected Shared Sub PickCategory()
+        Pick(Forms.EF23.iMainCat, "Work")
+        Pick(Forms.EF23.iSubCat, "Mail")
+        Pick(Forms.EF23.iCat, "Inbox")
+    End Sub
+End Class
