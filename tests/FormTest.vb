@@ -26,7 +26,8 @@ Public MustInherit Class FormTest
 
     ' Calls a control's protected On... method, so its event and the form's Handles clause run.
     Protected Shared Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
-        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(c, {If(e, EventArgs.Empty)})
+        Dim args = If(e, EventArgs.Empty)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(c, {args})
     End Sub
 
     Protected Shared Sub Press(c As Control, button As MouseButtons, Optional x As Integer = 0, Optional y As Integer = 0)

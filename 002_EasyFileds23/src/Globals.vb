@@ -1,5 +1,5 @@
 ''' <summary>
-''' The paths and the chosen category box that EF23, Alfa and AllFields share.
+''' The paths that EF23 and AllFields share, and the category box that last had the focus.
 ''' </summary>
 Module Globals
     ' The folder the program starts in; every list file sits below it.
