@@ -20,6 +20,11 @@ Public MustInherit Class FormTest
         IO.Directory.Delete(Dir, True)
     End Sub
 
+    Protected Sub WriteFile(path As String, ParamArray lines As String())
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.Combine(Dir, path)))
+        IO.File.WriteAllLines(IO.Path.Combine(Dir, path), lines)
+    End Sub
+
     Protected Function Lines(path As String) As String()
         Return IO.File.ReadAllLines(IO.Path.Combine(Dir, path))
     End Function
@@ -48,6 +53,11 @@ Public MustInherit Class FormTest
 
     Protected Shared Function Fields() As ComboBox()
         Return {Forms.EF23.iField1, Forms.EF23.iField2, Forms.EF23.iField3, Forms.EF23.iField4}
+    End Function
+
+    ' The four fields' texts, joined.
+    Protected Shared Function FieldTexts() As String
+        Return String.Concat(Fields().Select(Function(f) f.Text))
     End Function
 
     Protected Shared Sub PickCategory()

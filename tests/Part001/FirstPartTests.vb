@@ -8,7 +8,7 @@ Public Class FirstPartTests
     <Test> Public Sub StartOpensCollapsedWithTheMainCategoriesOfTheCurrentFolder()
         Assert.AreEqual(0, Lines("MainCat").Length)
         Forms.EF23 = Nothing
-        IO.File.WriteAllLines(IO.Path.Combine(Dir, "MainCat"), {"Work", "Home"})
+        WriteFile("MainCat", "Work", "Home")
         Forms.EF23.Show()
         Assert.AreEqual(21, Forms.EF23.Height)
         CollectionAssert.AreEqual({"Home", "Work"}, Forms.EF23.iMainCat.Items)

@@ -20,7 +20,7 @@ Public Class BarTests
     <Test> Public Sub StartOpensCollapsedWithTheMainCategoriesAtTheLastPosition()
         Assert.AreEqual(0, Lines("MainCat").Length)
         Forms.EF23 = Nothing
-        IO.File.WriteAllLines(IO.Path.Combine(Dir, "MainCat"), {"Work", "Home"})
+        WriteFile("MainCat", "Work", "Home")
         Dim left = GetSetting("EFNew23", "Pos", "Left", ""), top = GetSetting("EFNew23", "Pos", "Top", "")
         SaveSetting("EFNew23", "Pos", "Left", "50")
         SaveSetting("EFNew23", "Pos", "Top", "60")
@@ -95,7 +95,7 @@ Public Class BarTests
     <Test> Public Sub ClearEmptiesTheFourFields()
         Forms.EF23.iField1.Text = "a" : Forms.EF23.iField4.Text = "d"
         Press(Forms.EF23.iClear, MouseButtons.Left)
-        Assert.AreEqual("", Forms.EF23.iField1.Text & Forms.EF23.iField2.Text & Forms.EF23.iField3.Text & Forms.EF23.iField4.Text)
+        Assert.AreEqual("", FieldTexts())
     End Sub
 
     <Test> Public Sub FieldButtonsCopyClearAndPaste()

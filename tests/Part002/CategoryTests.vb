@@ -4,11 +4,6 @@
 Public Class CategoryTests
     Inherits FormTest
 
-    Private Sub WriteFile(path As String, ParamArray lines As String())
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.Combine(Dir, path)))
-        IO.File.WriteAllLines(IO.Path.Combine(Dir, path), lines)
-    End Sub
-
     <Test> Public Sub EnterAddsAMainCategory()
         Enter(Forms.EF23.iMainCat, "Work")
         CollectionAssert.AreEqual({"Work"}, Lines("MainCat"))
@@ -61,7 +56,7 @@ Public Class CategoryTests
         For Each field In Fields()
             CollectionAssert.AreEqual({"x", "y"}, field.Items)
         Next
-        Assert.AreEqual("1234", Forms.EF23.iField1.Text & Forms.EF23.iField2.Text & Forms.EF23.iField3.Text & Forms.EF23.iField4.Text)
+        Assert.AreEqual("1234", FieldTexts())
     End Sub
 
     <Test> Public Sub EnterInAFieldAddsAValueToAllFourLists()

@@ -25,7 +25,7 @@ Public Class SearchTests
     End Sub
 
     Private Sub OpenSearch(ParamArray lines As String())
-        IO.File.WriteAllLines(IO.Path.Combine(Dir, "AllFields"), lines)
+        WriteFile("AllFields", lines)
         Forms.EF23.iPrint.PerformClick()
     End Sub
 
@@ -45,7 +45,7 @@ Public Class SearchTests
     <Test> Public Sub MiddleClickGoesToTheLinesCategory()
         PickCategory()
         Enter(Forms.EF23.iField1, "alice")
-        IO.File.WriteAllLines(IO.Path.Combine(Dir, "Work/Mail/Inbox/#FieldsDEF"), {"1", "2", "3", "4"})
+        WriteFile("Work/Mail/Inbox/#FieldsDEF", "1", "2", "3", "4")
         Pick(Forms.EF23.iMainCat, "Home")
         Forms.EF23.iPrint.PerformClick()
         Forms.AllFields.LB.SelectedItem = "Work | Mail | Inbox | alice"
@@ -54,7 +54,7 @@ Public Class SearchTests
         CollectionAssert.AreEqual({"Mail"}, Forms.EF23.iSubCat.Items)
         CollectionAssert.AreEqual({"Inbox"}, Forms.EF23.iCat.Items)
         CollectionAssert.AreEqual({"alice"}, Forms.EF23.iField4.Items)
-        Assert.AreEqual("1234", Forms.EF23.iField1.Text & Forms.EF23.iField2.Text & Forms.EF23.iField3.Text & Forms.EF23.iField4.Text)
+        Assert.AreEqual("1234", FieldTexts())
     End Sub
 
     <Test> Public Sub GoingToALineOfTwoPartsLeavesTheCategoryEmpty()
