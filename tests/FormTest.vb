@@ -9,7 +9,7 @@ Public MustInherit Class FormTest
         Dir = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(Dir)
         ChDir(Dir)
-        MP = Dir & "\"
+        MP = Dir & "\" : pLMC = Nothing : pLC = Nothing : pLF = Nothing
         Forms.EF23.Show()
     End Sub
 
@@ -64,5 +64,26 @@ Public MustInherit Class FormTest
         Pick(Forms.EF23.iMainCat, "Work")
         Pick(Forms.EF23.iSubCat, "Mail")
         Pick(Forms.EF23.iCat, "Inbox")
+    End Sub
+
+    ' Chooses a category, then another main or sub category, and adds and saves from the boxes
+    ' below it, as also before any category is chosen. Nothing may reach the old category's files,
+    ' and the top folder holds only topFiles.
+    Protected Sub AssertNothingReachesTheOldCategory(ParamArray topFiles As String())
+        WriteFile("Work/Mail/Inbox/#Fields", "x")
+        Enter(Forms.EF23.iSubCat, "Mail")
+        Press(Forms.EF23.iDEFs, MouseButtons.Left)
+        For Each box In {Forms.EF23.iMainCat, Forms.EF23.iSubCat}
+            PickCategory()
+            Pick(box, "Other")
+            Assert.AreEqual(0, Forms.EF23.iCat.Items.Count + Forms.EF23.iField1.Items.Count, box.Name)
+            Enter(Forms.EF23.iCat, "Sent")
+            Enter(Forms.EF23.iField1, "y")
+            Press(Forms.EF23.iDEFs, MouseButtons.Left)
+        Next
+        CollectionAssert.DoesNotContain(Lines("Work/Mail/Cat"), "Sent")
+        CollectionAssert.AreEqual({"x"}, Lines("Work/Mail/Inbox/#Fields"))
+        Assert.IsEmpty(Lines("Work/Mail/Inbox/#FieldsDEF"))
+        CollectionAssert.AreEquivalent(topFiles, IO.Directory.GetFiles(Dir).Select(AddressOf IO.Path.GetFileName))
     End Sub
 End Class

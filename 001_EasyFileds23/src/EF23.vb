@@ -162,9 +162,9 @@ Public Class EF23
     End Sub
 
     Private Sub iDEFs_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles iDEFs.MouseDown
-        If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' pLF is the folder of the last selected Cat, so these defaults are reloaded when that
-            ' Cat is chosen again.
+        If e.Button = Windows.Forms.MouseButtons.Left And pLF <> "" Then
+            ' pLF is the folder of the selected Cat, so these defaults are reloaded when that Cat is
+            ' chosen again. It is empty while no Cat is chosen, and nothing is saved then.
             FileOpen(1, pLF + "#FieldsDEF", OpenMode.Output)
             ' FF ends each value with a line break so that LineInput reads one field per line.
             Print(1, iField1.Text + FF)
@@ -206,11 +206,18 @@ Public Class EF23
         pLMC = MP + iMainCat.Text + "\"
         iSubCat.Items.Clear()
         iSubCat.Text = ""
+        iCat.Items.Clear()
         iCat.Text = ""
         iField1.Text = ""
         iField2.Text = ""
         iField3.Text = ""
         iField4.Text = ""
+        iField1.Items.Clear()
+        iField2.Items.Clear()
+        iField3.Items.Clear()
+        iField4.Items.Clear()
+        pLC = ""
+        pLF = ""
         FileOpen(1, pLMC + "SubCat", OpenMode.Append)
         FileClose(1)
         FileOpen(1, pLMC + "SubCat", OpenMode.Input)
@@ -228,7 +235,7 @@ Public Class EF23
     End Sub
 
     Private Sub iSubCat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles iSubCat.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) And pLMC <> "" Then
             FileOpen(1, pLMC + "SubCat", OpenMode.Append)
             Print(1, iSubCat.Text + FF)
             FileClose(1)
@@ -248,6 +255,11 @@ Public Class EF23
         iField2.Text = ""
         iField3.Text = ""
         iField4.Text = ""
+        iField1.Items.Clear()
+        iField2.Items.Clear()
+        iField3.Items.Clear()
+        iField4.Items.Clear()
+        pLF = ""
         FileOpen(1, pLC + "Cat", OpenMode.Append)
         FileClose(1)
         FileOpen(1, pLC + "Cat", OpenMode.Input)
@@ -264,7 +276,7 @@ Public Class EF23
     End Sub
 
     Private Sub iCat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles iCat.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) And pLC <> "" Then
             FileOpen(1, pLC + "Cat", OpenMode.Append)
             Print(1, iCat.Text + FF)
             FileClose(1)
@@ -304,18 +316,19 @@ Public Class EF23
         FileClose(1)
         FileOpen(1, pLF + "#FieldsDEF", OpenMode.Input)
         ' Each pass reads four lines, one per field, in the order written by the left-click save
-        ' in iDEFs_MouseDown. If the file holds more than four lines, the last group of four wins.
+        ' in iDEFs_MouseDown. If the file holds more than four lines, the last group of four wins,
+        ' and a last group cut short by a field's own line break fills only the fields it reaches.
         Do Until EOF(1)
             iField1.Text = LineInput(1)
-            iField2.Text = LineInput(1)
-            iField3.Text = LineInput(1)
-            iField4.Text = LineInput(1)
+            If Not EOF(1) Then iField2.Text = LineInput(1)
+            If Not EOF(1) Then iField3.Text = LineInput(1)
+            If Not EOF(1) Then iField4.Text = LineInput(1)
         Loop
         FileClose(1)
     End Sub
 
     Private Sub iField1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles iField1.KeyPress, iField3.KeyPress, iField4.KeyPress, iField2.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) And pLF <> "" Then
             FileOpen(1, pLF + "#Fields", OpenMode.Append)
             ' sender is an Object, so Text is resolved at run time.
             Print(1, sender.Text & FF)

@@ -84,12 +84,12 @@ Public Class AllFields
                     FileClose(1)
                     FileOpen(1, pLF & "#FieldsDEF", OpenMode.Input)
                     ' Each pass reads four lines; a later group of four replaces the earlier
-                    ' defaults.
+                    ' defaults, and a last group cut short fills only the fields it reaches.
                     Do Until EOF(1)
                         EF23.iField1.Text = LineInput(1)
-                        EF23.iField2.Text = LineInput(1)
-                        EF23.iField3.Text = LineInput(1)
-                        EF23.iField4.Text = LineInput(1)
+                        If Not EOF(1) Then EF23.iField2.Text = LineInput(1)
+                        If Not EOF(1) Then EF23.iField3.Text = LineInput(1)
+                        If Not EOF(1) Then EF23.iField4.Text = LineInput(1)
                     Loop
                     FileClose(1)
                 End If

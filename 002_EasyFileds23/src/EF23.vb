@@ -148,7 +148,7 @@ Private Sub iDEFs_Click(sender As Object, e As EventArgs) Handles iDEFs.Click
 End Sub
 
 Private Sub iDEFs_MouseDown(sender As Object, e As MouseEventArgs) Handles iDEFs.MouseDown
-    If e.Button = Windows.Forms.MouseButtons.Left Then
+    If e.Button = Windows.Forms.MouseButtons.Left And pLF <> "" Then
         '-----------
         FileOpen(1, pLF & "#FieldsDEF", OpenMode.Output)
         ' FF ends each value with CRLF, so every field is one line. A field that contains its own
@@ -205,7 +205,8 @@ Private Sub iMainCat_SelectedIndexChanged(sender As Object, e As EventArgs) Hand
     ' level and sets pLMC, so the path chain is MP\MainCat\SubCat\Cat\.
     CreateDir(MP & iMainCat.Text)
     pLMC = MP & iMainCat.Text & "\"
-    iSubCat.Items.Clear() : iSubCat.Text = "" : iCat.Text = "" : iField1.Text = "" : iField2.Text = "" : iField3.Text = "" : iField4.Text = ""
+    iSubCat.Items.Clear() : iSubCat.Text = "" : iCat.Items.Clear() : iCat.Text = "" : iField1.Text = "" : iField2.Text = "" : iField3.Text = "" : iField4.Text = ""
+    iField1.Items.Clear() : iField2.Items.Clear() : iField3.Items.Clear() : iField4.Items.Clear() : pLC = "" : pLF = ""
 
     ' Appending and then closing creates SubCat when it is missing, so the Input open below always
     ' finds a file.
@@ -228,7 +229,7 @@ End Sub
 Private Sub iSubCat_KeyPress(sender As Object, e As KeyPressEventArgs) Handles iSubCat.KeyPress
     If e.KeyChar = vbCr Then
         Dim i As Byte = 0
-        If Not iSubCat.Text = "" Then
+        If Not iSubCat.Text = "" And pLMC <> "" Then
             i = 5
             For n = 0 To iSubCat.Items.Count - 1
                 If UCase(iSubCat.Items(n)) = UCase(iSubCat.Text) Then
@@ -259,6 +260,7 @@ Private Sub iSubCat_SelectedIndexChanged(sender As Object, e As EventArgs) Handl
     CreateDir(pLMC & iSubCat.Text)
     pLC = pLMC & iSubCat.Text & "\"
     iCat.Items.Clear() : iCat.Text = "" : iField1.Text = "" : iField2.Text = "" : iField3.Text = "" : iField4.Text = ""
+    iField1.Items.Clear() : iField2.Items.Clear() : iField3.Items.Clear() : iField4.Items.Clear() : pLF = ""
 
     ' Same create-if-missing step as SubCat, for the Cat list of this SubCat folder.
     FileOpen(1, pLC & "Cat", OpenMode.Append)
@@ -280,7 +282,7 @@ End Sub
 Private Sub iCat_KeyPress(sender As Object, e As KeyPressEventArgs) Handles iCat.KeyPress
     If e.KeyChar = vbCr Then
         Dim i As Byte = 0
-        If Not iCat.Text = "" Then
+        If Not iCat.Text = "" And pLC <> "" Then
             i = 5
             For n = 0 To iCat.Items.Count - 1
                 If UCase(iCat.Items(n)) = UCase(iCat.Text) Then
@@ -328,12 +330,13 @@ Private Sub iCat_SelectedIndexChanged(sender As Object, e As EventArgs) Handles 
     FileOpen(1, pLF & "#FieldsDEF", OpenMode.Input)
     ' Reads the defaults in groups of four lines, one per field, as written by a left click on
     ' iDEFs. If the file holds several groups, the last group wins. An empty file leaves the
-    ' fields blank. The line count must be a multiple of four, or LineInput reads past the end.
+    ' fields blank, and a last group cut short by a field's own line break fills only the fields
+    ' it reaches.
     Do While Not EOF(1)
         iField1.Text = LineInput(1)
-        iField2.Text = LineInput(1)
-        iField3.Text = LineInput(1)
-        iField4.Text = LineInput(1)
+        If Not EOF(1) Then iField2.Text = LineInput(1)
+        If Not EOF(1) Then iField3.Text = LineInput(1)
+        If Not EOF(1) Then iField4.Text = LineInput(1)
     Loop
     FileClose(1)
 
@@ -342,7 +345,7 @@ End Sub
 Private Sub iField1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles iField1.KeyPress, iField2.KeyPress, iField3.KeyPress, iField4.KeyPress
     If e.KeyChar = vbCr Then
         Dim i As Byte = 0
-        If sender.Text <> "" Then
+        If sender.Text <> "" And pLF <> "" Then
             i = 5
             ' All four field lists are filled with the same items, so checking iField1 alone
             ' covers every field. The match ignores case.
@@ -375,6 +378,7 @@ Private Sub iPrint_Click(sender As Object, e As EventArgs) Handles iPrint.Click
     FileOpen(2, MP & "AllFields", OpenMode.Append)
     FileClose(2)
     FileOpen(2, MP & "AllFields", OpenMode.Input)
+    AllFields.LB.Items.Clear()
     Do While Not EOF(2)
         AllFields.LB.Items.Add(LineInput(2))
     Loop

@@ -49,6 +49,18 @@ Public Class FirstPartTests
         Assert.IsFalse(IO.File.Exists(IO.Path.Combine(Dir, "AllFields")))
     End Sub
 
+    <Test> Public Sub ChoosingAnotherMainOrSubCategoryDropsTheOldCategorysListsAndPath()
+        AssertNothingReachesTheOldCategory("MainCat")
+    End Sub
+
+    <Test> Public Sub ChoosingACategoryLoadsTheDefaultsOfALastShortGroup()
+        WriteFile("Work/Mail/Inbox/#FieldsDEF", "a", "b", "c", "d", "e")
+        PickCategory()
+        Assert.AreEqual("ebcd", FieldTexts())
+        Pick(Forms.EF23.iCat, "Sent")
+        Assert.AreEqual("", FieldTexts())
+    End Sub
+
     <Test> Public Sub FocusPlacesTheLetterPadUnderTheBoxWithoutShowingIt()
         Forms.EF23.Location = New Point(30, 40)
         Dim n = 0

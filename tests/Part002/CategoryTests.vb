@@ -57,6 +57,16 @@ Public Class CategoryTests
             CollectionAssert.AreEqual({"x", "y"}, field.Items)
         Next
         Assert.AreEqual("1234", FieldTexts())
+        ' A default saved with its own line break leaves a last group of one line.
+        WriteFile("Work/Mail/Sent/#FieldsDEF", "a", "b", "c", "d", "e")
+        Pick(Forms.EF23.iCat, "Sent")
+        Assert.AreEqual("e", Forms.EF23.iField1.Text)
+        Forms.EF23.iCat.SelectedItem = "Inbox"
+        Assert.AreEqual("1234", FieldTexts())
+    End Sub
+
+    <Test> Public Sub ChoosingAnotherMainOrSubCategoryDropsTheOldCategorysListsAndPath()
+        AssertNothingReachesTheOldCategory("AllFields", "MainCat")
     End Sub
 
     <Test> Public Sub EnterInAFieldAddsAValueToAllFourLists()

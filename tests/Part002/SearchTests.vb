@@ -55,6 +55,9 @@ Public Class SearchTests
         CollectionAssert.AreEqual({"Inbox"}, Forms.EF23.iCat.Items)
         CollectionAssert.AreEqual({"alice"}, Forms.EF23.iField4.Items)
         Assert.AreEqual("1234", FieldTexts())
+        WriteFile("Work/Mail/Inbox/#FieldsDEF", "1", "2", "3", "4", "5")
+        Press(Forms.AllFields.LB, MouseButtons.Middle)
+        Assert.AreEqual("5234", FieldTexts())
     End Sub
 
     <Test> Public Sub GoingToALineOfTwoPartsLeavesTheCategoryEmpty()
