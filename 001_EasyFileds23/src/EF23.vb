@@ -174,7 +174,7 @@ Public Class EF23
             FileClose(1)
         ElseIf e.Button = Windows.Forms.MouseButtons.Middle Then
             Clipboard.SetText(MP)
-            ToolTip1.SetToolTip(iDEFs, ("LSave DEFs/MCopyMP/RShowMP"))
+            ToolTip1.SetToolTip(iDEFs, "LSave DEFs/MCopyMP/RShowMP")
         ElseIf e.Button = Windows.Forms.MouseButtons.Right Then
             ToolTip1.SetToolTip(iDEFs, MP)
         End If
