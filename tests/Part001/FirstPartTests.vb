@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 23: the first part's own bar, where its code differs from the second part's: it writes
+''' The first part's own bar, where its code differs from the second part's: it writes
 ''' duplicates, writes no AllFields lines and only places the letter pad.
 ''' </summary>
 Public Class FirstPartTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 1-10: the bar itself.
+''' The bar itself.
 ''' </summary>
 Public Class BarTests
     Inherits FormTest

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 11-17: adding and choosing main categories, sub categories, categories and field values.
+''' Adding and choosing main categories, sub categories, categories and field values.
 ''' </summary>
 Public Class CategoryTests
     Inherits FormTest

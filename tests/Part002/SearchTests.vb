@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 18-22: the letter pad and the All Fields search window.
+''' The letter pad and the All Fields search window.
 ''' </summary>
 Public Class SearchTests
     Inherits FormTest
